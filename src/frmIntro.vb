@@ -142,6 +142,12 @@ Public Class frmIntro
         frmText.Show()
     End Sub
 
+    Private Sub Label6_Click(sender As System.Object, e As System.EventArgs) Handles Label6.Click
+        frmOptimizeForTouchscreen.Left = Me.Left
+        frmOptimizeForTouchscreen.Top = Me.Top - frmOptimizeForTouchscreen.Height - 8
+        frmOptimizeForTouchscreen.Show()
+    End Sub
+
     Private Sub Label9_Click(sender As System.Object, e As System.EventArgs) Handles Label9.Click
         TryIt()
         ' TryIt leaves lblGreen untouched, so it is hidden here after the prompt is shown.

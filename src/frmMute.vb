@@ -1,0 +1,3 @@
+Public Class frmMute
+
+End Class
