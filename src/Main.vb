@@ -421,6 +421,8 @@ Public Class Main
         On Error Resume Next
         ' The synthesizer is disposed before the forms close, and this form is closed last.
         synth.Dispose()
+        ' Mono's NotifyIcon does not join components, so closing this form would leave it in the tray.
+        NotifyIcon1.Dispose()
         frmOptimizeForTouchscreen.Close()
         frmAddWebSites.Close()
         frmMute.Close()

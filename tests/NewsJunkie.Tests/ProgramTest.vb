@@ -31,6 +31,8 @@ Public MustInherit Class ProgramTest
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ' Mono's NotifyIcon does not join the form's components, so closing Main leaves it in the tray.
+        If Forms.m_Main IsNot Nothing Then Forms.m_Main.NotifyIcon1.Dispose()
         Forms.frmMute = Nothing
         Forms.frmAddWebSites = Nothing
         Forms.frmOptimizeForTouchscreen = Nothing
