@@ -77,9 +77,9 @@ Public Class frmAddWebSites
     ''' A filled box writes its file and shows its entry with that caption. An empty box deletes the
     ''' file and hides the entry, as Main's Load does when the file is absent.
     ''' </summary>
-    Private Sub SaveNews(txt As TextBox, item As ToolStripMenuItem, sep As ToolStripSeparator, xxx As String, ByRef SaveNews As Object)
+    Private Sub SaveNews(txt As TextBox, item As ToolStripMenuItem, sep As ToolStripSeparator, xxx As String, ByRef MyText As Object)
         On Error Resume Next
-        SaveNews = txt.Text
+        MyText = txt.Text
         If txt.Text = "" Then
             item.Visible = False
             sep.Visible = False

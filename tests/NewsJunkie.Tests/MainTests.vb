@@ -8,8 +8,8 @@ Public Class MainTests
         Assert.True(Forms.Main.News1.Available)
         Assert.Equal("bbc.com", Forms.Main.News1.Text)
         Assert.True(Forms.Main.News1a.Available)
-        Assert.False(Forms.Main.News2.Available)
-        Assert.False(Forms.Main.News2a.Available)
+        Assert.False(Forms.Main.News3.Available)
+        Assert.False(Forms.Main.News3a.Available)
     End Sub
 
     <Fact>
