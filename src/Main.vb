@@ -433,9 +433,9 @@ Public Class Main
 
     Private Sub SendEscapeKeyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         On Error Resume Next
-        SendKeys.Send(27)
+        SendKeys.Send("{ESC}")
         Application.DoEvents()
-        SendKeys.Send(27)
+        SendKeys.Send("{ESC}")
     End Sub
 
     Public Sub playclick()
