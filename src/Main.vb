@@ -302,12 +302,12 @@ Public Class Main
         Me.Show()
     End Sub
 
-    Public Sub speak(xxx)
+    Public Sub speak(message)
         On Error Resume Next
         ' Pending speech is cancelled first, so new text replaces what is playing instead of
         ' queueing behind it.
         synth.SpeakAsyncCancelAll()
-        synth.SpeakAsync(LCase(xxx))
+        synth.SpeakAsync(LCase(message))
     End Sub
     Public Sub StopSpeaking()
         On Error Resume Next
@@ -500,15 +500,15 @@ Public Class Main
     ''' When the read fails, MyText keeps its old value, so SaveNews1 to SaveNews3 stay "" as set in
     ''' New.
     ''' </summary>
-    Public Sub ReadMe(xxx, ByRef MyText)
+    Public Sub ReadMe(fileName, ByRef MyText)
         On Error Resume Next
-        MyText = My.Computer.FileSystem.ReadAllText(ApplicationData & "\NewsJunkie\" & xxx)
+        MyText = My.Computer.FileSystem.ReadAllText(ApplicationData & "\NewsJunkie\" & fileName)
     End Sub
 
-    Public Sub WriteMe(xxx, MyText)
+    Public Sub WriteMe(fileName, MyText)
         On Error Resume Next
         ' Append is False, so each write replaces the whole file.
-        My.Computer.FileSystem.WriteAllText(ApplicationData & "\NewsJunkie\" & xxx, MyText, False)
+        My.Computer.FileSystem.WriteAllText(ApplicationData & "\NewsJunkie\" & fileName, MyText, False)
     End Sub
 
     Private Sub ToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitMMAprogram.Click

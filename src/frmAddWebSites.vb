@@ -42,14 +42,14 @@ Public Class frmAddWebSites
     ''' The caption is the only record of state, as in Main's Customize Your Content toggles. The
     ''' file's name is the one that Main's Load checks.
     ''' </summary>
-    Private Sub ToggleSite(lbl As Label, item As ToolStripMenuItem, xxx As String)
+    Private Sub ToggleSite(lbl As Label, item As ToolStripMenuItem, fileName As String)
         On Error Resume Next
         If lbl.Text = "SHOW " & item.Text Then
             ShowSite(lbl, item)
-            My.Computer.FileSystem.DeleteFile(Main.ApplicationData & "\NewsJunkie\" & xxx)
+            My.Computer.FileSystem.DeleteFile(Main.ApplicationData & "\NewsJunkie\" & fileName)
         Else
             HideSite(lbl, item)
-            Main.WriteMe(xxx, "Hide")
+            Main.WriteMe(fileName, "Hide")
         End If
     End Sub
 
@@ -77,15 +77,15 @@ Public Class frmAddWebSites
     ''' A filled box writes its file and shows its entry with that caption. An empty box deletes the
     ''' file and hides the entry, as Main's Load does when the file is absent.
     ''' </summary>
-    Private Sub SaveNews(txt As TextBox, item As ToolStripMenuItem, sep As ToolStripSeparator, xxx As String, ByRef MyText As Object)
+    Private Sub SaveNews(txt As TextBox, item As ToolStripMenuItem, sep As ToolStripSeparator, fileName As String, ByRef MyText As Object)
         On Error Resume Next
         MyText = txt.Text
         If txt.Text = "" Then
             item.Visible = False
             sep.Visible = False
-            My.Computer.FileSystem.DeleteFile(Main.ApplicationData & "\NewsJunkie\" & xxx)
+            My.Computer.FileSystem.DeleteFile(Main.ApplicationData & "\NewsJunkie\" & fileName)
         Else
-            Main.WriteMe(xxx, txt.Text)
+            Main.WriteMe(fileName, txt.Text)
             item.Text = txt.Text
             item.Visible = True
             sep.Visible = True
