@@ -189,7 +189,7 @@ Public Class Main
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' On Error Resume Next means a failed step is skipped and loading continues with the next
         ' file check.
         On Error Resume Next
@@ -401,7 +401,7 @@ Public Class Main
     End Sub
 
 
-    Private Sub GoogleToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Google.Click
+    Private Sub Google_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Google.Click
         On Error Resume Next
         Process.Start("www.google.com")
     End Sub
@@ -460,7 +460,7 @@ Public Class Main
         ExitProgram()
     End Sub
 
-    Private Sub HowToDragToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HowToDrag.Click
+    Private Sub HowToDrag_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HowToDrag.Click
         frmText.lblText.Text = "To drag, place the cursor over the UPPER light gray bar or just to the RIGHT of the 2 part gray bar, press/hold/drag. IMPORTANT NOTE: If you are optimized for touchscreen, it is essential that you press your finger over the area to the RIGHT of the 2 part gray bar (about 1/2 inch away) and then press/hold/drag. To see your current target drag area, press and hold or just tap the Blue square."
         speak(frmText.lblText.Text)
         frmText.Left = Me.Left
@@ -511,7 +511,7 @@ Public Class Main
         My.Computer.FileSystem.WriteAllText(ApplicationData & "\NewsJunkie\" & fileName, MyText, False)
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitMMAprogram.Click
+    Private Sub ExitMMAprogram_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitMMAprogram.Click
         ExitProgram()
     End Sub
 
@@ -525,7 +525,7 @@ Public Class Main
         Process.Start("www.Twitter.com")
     End Sub
 
-    Private Sub ShowGoogleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowGoogle.Click
+    Private Sub ShowGoogle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowGoogle.Click
         On Error Resume Next
         ' The menu caption is the only record of state, and it must match the text set in
         ' ShowGoogleNo exactly. Any other caption, including the designer's "(Hide) Google",
@@ -622,7 +622,7 @@ Public Class Main
         ShowYouTube.Image = My.Resources.SquareGray
     End Sub
 
-    Private Sub HideYouTubeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowYouTube.Click
+    Private Sub ShowYouTube_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowYouTube.Click
         On Error Resume Next
         If ShowYouTube.Text = "SHOW YouTube" Then
             SHOWYouTubeYes()
@@ -650,11 +650,11 @@ Public Class Main
     Private Sub NotifyIcon1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseDoubleClick
     End Sub
 
-    Private Sub ABCNewsToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ABCNewsToolStripMenuItem.Click
+    Private Sub ABCNewsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ABCNewsToolStripMenuItem.Click
         ABCnews()
     End Sub
 
-    Private Sub CBSNewsToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBSNewsToolStripMenuItem.Click
+    Private Sub CBSNewsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBSNewsToolStripMenuItem.Click
         CBSNews()
     End Sub
 
@@ -674,17 +674,17 @@ Public Class Main
         frmAddWebSites.Show()
     End Sub
 
-    Private Sub News1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles News1.Click
+    Private Sub News1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles News1.Click
         On Error Resume Next
         Process.Start("www." & News1.Text)
     End Sub
 
-    Private Sub News2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles News2.Click
+    Private Sub News2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles News2.Click
         On Error Resume Next
         Process.Start("www." & News2.Text)
     End Sub
 
-    Private Sub News3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles News3.Click
+    Private Sub News3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles News3.Click
         On Error Resume Next
         Process.Start("www." & News3.Text)
     End Sub

@@ -42,27 +42,27 @@ Public Class frmIntro
     ''' The form has no border, so these handlers and the title label's ones below are what let the
     ''' user drag it.
     ''' </summary>
-    Private Sub Me1(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub frmIntro_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         dragDown()
     End Sub
 
-    Private Sub Me2(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub frmIntro_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         dragMove()
     End Sub
 
-    Private Sub Me3(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub frmIntro_MouseUp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         dragUp()
     End Sub
 
-    Private Sub lblMuteMyAds1(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lblMuteMyAds.MouseDown
+    Private Sub lblMuteMyAds_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lblMuteMyAds.MouseDown
         dragDown()
     End Sub
 
-    Private Sub lblMuteMyAds2(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lblMuteMyAds.MouseMove
+    Private Sub lblMuteMyAds_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lblMuteMyAds.MouseMove
         dragMove()
     End Sub
 
-    Private Sub lblMuteMyAds3(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lblMuteMyAds.MouseUp
+    Private Sub lblMuteMyAds_MouseUp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lblMuteMyAds.MouseUp
         dragUp()
     End Sub
 
@@ -94,7 +94,7 @@ Public Class frmIntro
         Main.SoundMuted()
     End Sub
 
-    Private Sub lblWords_Click(sender As System.Object, e As System.EventArgs) Handles lblWorks.Click
+    Private Sub lblWorks_Click(sender As System.Object, e As System.EventArgs) Handles lblWorks.Click
         Main.speak(lblWorks.Text)
     End Sub
 

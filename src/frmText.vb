@@ -24,13 +24,13 @@ Public Class frmText
     Private Sub dragUp()
         drag = False
     End Sub
-    Private Sub Me1(sender As Object, e As MouseEventArgs) Handles lblText.MouseDown
+    Private Sub lblText_MouseDown(sender As Object, e As MouseEventArgs) Handles lblText.MouseDown
         dragDown()
     End Sub
-    Private Sub Me2(sender As Object, e As MouseEventArgs) Handles lblText.MouseMove
+    Private Sub lblText_MouseMove(sender As Object, e As MouseEventArgs) Handles lblText.MouseMove
         dragMove()
     End Sub
-    Private Sub Me3(sender As Object, e As MouseEventArgs) Handles lblText.MouseUp
+    Private Sub lblText_MouseUp(sender As Object, e As MouseEventArgs) Handles lblText.MouseUp
         dragUp()
     End Sub
 
