@@ -347,7 +347,7 @@ Public Class Main
     ''' The note is placed just right of the speaker label, level with it.
     ''' </summary>
     Public Sub SoundMuted()
-        frmMute.lblnfoText.Text = "Muted"
+        frmMute.lblInfoText.Text = "Muted"
         frmMute.Left = Me.Left + lblSpeakerX.Width + 8
         frmMute.Top = Me.Top + lblSpeakerX.Top + 6
         frmMute.Show()

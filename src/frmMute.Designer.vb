@@ -22,21 +22,21 @@ Partial Class frmMute
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.lblnfoText = New System.Windows.Forms.Label()
+        Me.lblInfoText = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
-        'lblnfoText
+        'lblInfoText
         '
-        Me.lblnfoText.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.lblnfoText.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.lblnfoText.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblnfoText.ForeColor = System.Drawing.Color.White
-        Me.lblnfoText.Location = New System.Drawing.Point(0, 0)
-        Me.lblnfoText.Name = "lblnfoText"
-        Me.lblnfoText.Size = New System.Drawing.Size(64, 28)
-        Me.lblnfoText.TabIndex = 0
-        Me.lblnfoText.Text = "Muted"
-        Me.lblnfoText.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblInfoText.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.lblInfoText.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblInfoText.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblInfoText.ForeColor = System.Drawing.Color.White
+        Me.lblInfoText.Location = New System.Drawing.Point(0, 0)
+        Me.lblInfoText.Name = "lblInfoText"
+        Me.lblInfoText.Size = New System.Drawing.Size(64, 28)
+        Me.lblInfoText.TabIndex = 0
+        Me.lblInfoText.Text = "Muted"
+        Me.lblInfoText.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'frmMute
         '
@@ -44,7 +44,7 @@ Partial Class frmMute
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(64, 28)
         Me.ControlBox = False
-        Me.Controls.Add(Me.lblnfoText)
+        Me.Controls.Add(Me.lblInfoText)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -57,5 +57,5 @@ Partial Class frmMute
 
     End Sub
 
-    Friend WithEvents lblnfoText As System.Windows.Forms.Label
+    Friend WithEvents lblInfoText As System.Windows.Forms.Label
 End Class

@@ -8,7 +8,7 @@ Public Class AddedFormsTests
         Raise(main.lblSpeakerX, "OnMouseEnter")
         Dim note = Forms.frmMute
         Assert.True(note.Visible)
-        Assert.Equal("Muted", note.lblnfoText.Text)
+        Assert.Equal("Muted", note.lblInfoText.Text)
         Assert.Equal(main.Left + main.lblSpeakerX.Width + 8, note.Left)
         Assert.Equal(main.Top + main.lblSpeakerX.Top + 6, note.Top)
         Raise(main.lbl25Cover, "OnMouseEnter")
