@@ -184,7 +184,7 @@ Public Class Main
         If Math.Abs(posX - Windows.Forms.Cursor.Position.X) > 8 _
            Or Math.Abs(posY - Windows.Forms.Cursor.Position.Y) > 8 Then Exit Sub
 
-        Context1.Show(Me.Left + Me.Width + 8, Me.Top - 0)
+        Context1.Show(Me.Left + Me.Width + 8, Me.Top)
 
 
     End Sub
@@ -271,7 +271,7 @@ Public Class Main
     End Sub
 
     Private Sub Context1Show()
-        Context1.Show(Me.Left + Me.Width + 8, Me.Top - 0)
+        Context1.Show(Me.Left + Me.Width + 8, Me.Top)
     End Sub
 
     Public Sub GoogleOpen()
